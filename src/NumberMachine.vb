@@ -1,0 +1,17 @@
+''' <summary>
+''' Holds no state, so each handler's fresh instance gives identical results.
+''' </summary>
+Public Class NumberMachine
+
+    Function DoAddition(ByVal x As Int16, ByVal y As Int16) As Int16
+        Dim myAnswer As Int16
+        myAnswer = x + y
+        Return myAnswer
+    End Function
+    Function DoSubtraction(ByVal x As Int16, ByVal y As Int16) As Int16
+        Dim myAnswer As Int16
+        myAnswer = x - y
+        Return myAnswer
+    End Function
+
+End Class

@@ -1,0 +1,63 @@
+Public Class Form1
+    '  Master Declarations
+    Dim firstNumber, secondNumber, myAnswer As Int16
+    Private Sub btnAddF_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAddF.Click
+        ' CSng throws on empty or non-numeric text; the Single is then rounded into Int16, so 2.5
+        ' becomes 2 and 3.5 becomes 4.
+        firstNumber = CSng(txtThird.Text)
+        secondNumber = CSng(txtFourth.Text)
+        lblFunctionAnswer.Text = AddThem(firstNumber, secondNumber)
+
+    End Sub
+
+    Private Sub btnSubtractF_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSubtractF.Click
+        firstNumber = CSng(txtThird.Text)
+        secondNumber = CSng(txtFourth.Text)
+        lblFunctionAnswer.Text = SubtractThem(firstNumber, secondNumber)
+    End Sub
+    Private Function AddThem(ByVal x As Int16, ByVal y As Int16) As Int16
+        ' Int16 arithmetic, so 30000 + 20000 overflows instead of returning 50000.
+        Return x + y
+    End Function
+    Private Function SubtractThem(ByVal x As Int16, ByVal y As Int16) As Int16
+        Return x - y
+    End Function
+
+    Private Sub btnClearF_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnClearF.Click
+        txtThird.Clear()
+        txtFourth.Clear()
+        lblFunctionAnswer.Text = ""
+        txtThird.Focus()
+    End Sub
+
+    Private Sub btnAdd_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAdd.Click
+        Dim newValues As New NumberMachine()
+        ' CInt accepts values beyond Int16, but narrowing into firstNumber then throws for them,
+        ' e.g. 40000.
+        firstNumber = CInt(txtFirst.Text)
+        secondNumber = CInt(txtSecond.Text)
+        myAnswer = newValues.DoAddition(firstNumber, secondNumber)
+        lblClassAnswer.Text = myAnswer
+    End Sub
+
+    Private Sub btnSubtract_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSubtract.Click
+        Dim newValues As New NumberMachine()
+        firstNumber = CInt(txtFirst.Text)
+        secondNumber = CInt(txtSecond.Text)
+        myAnswer = newValues.DoSubtraction(firstNumber, secondNumber)
+        lblClassAnswer.Text = myAnswer
+    End Sub
+
+    Private Sub btnClear_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnClear.Click
+        txtFirst.Clear()
+        txtSecond.Clear()
+        lblClassAnswer.Text = ""
+        txtFirst.Focus()
+
+    End Sub
+
+    Private Sub btnEnd_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnEnd.Click
+        Me.Close()
+    End Sub
+
+End Class
