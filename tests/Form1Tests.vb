@@ -1,0 +1,93 @@
+Imports System.Windows.Forms
+Imports Xunit
+
+' Drives a shown Form1 as a user does: text in the boxes, a click on a button, the answer label read.
+Public Class Form1Tests
+    Implements IDisposable
+
+    Private ReadOnly form As New Intro2Classes.Form1()
+
+    Public Sub New()
+        form.Show()
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        form.Dispose()
+    End Sub
+
+    Private Function Find(name As String) As Control
+        Return form.Controls.Find(name, True)(0)
+    End Function
+
+    ' Types x and y into a group's two boxes, presses its button and returns its answer label.
+    Private Function Press(boxes As String, button As String, x As String, y As String) As String
+        Dim names = boxes.Split(","c)
+        Find(names(0)).Text = x
+        Find(names(1)).Text = y
+        CType(Find(button), Button).PerformClick()
+        Return Find(names(2)).Text
+    End Function
+
+    Private Const UsingFunctions = "txtThird,txtFourth,lblFunctionAnswer"
+    Private Const UsingAClassObject = "txtFirst,txtSecond,lblClassAnswer"
+
+    <Theory>
+    <InlineData(UsingFunctions, "btnAddF")>
+    <InlineData(UsingAClassObject, "btnAdd")>
+    Public Sub AddShowsTheSum(boxes As String, button As String)
+        Assert.Equal("17", Press(boxes, button, "7", "10"))
+    End Sub
+
+    <Theory>
+    <InlineData(UsingFunctions, "btnSubtractF")>
+    <InlineData(UsingAClassObject, "btnSubtract")>
+    Public Sub SubtractShowsTheDifference(boxes As String, button As String)
+        Assert.Equal("-3", Press(boxes, button, "7", "10"))
+    End Sub
+
+    <Theory>
+    <InlineData(UsingFunctions, "btnAddF", "btnClearF")>
+    <InlineData(UsingAClassObject, "btnAdd", "btnClear")>
+    Public Sub ClearEmptiesTheBoxesAndTheAnswer(boxes As String, add As String, clear As String)
+        Press(boxes, add, "7", "10")
+        Press(boxes, clear, "7", "10")
+        For Each name In boxes.Split(","c)
+            Assert.Equal("", Find(name).Text)
+        Next
+    End Sub
+
+    <Fact>
+    Public Sub EndClosesTheForm()
+        CType(Find("btnEnd"), Button).PerformClick()
+        Assert.True(form.IsDisposed)
+    End Sub
+
+    <Fact>
+    Public Sub TheProgramStartsAndStaysOpen()
+        ' The built program as a user starts it, from the folder it was built into.
+        Using program = Process.Start("mono", """" & IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Intro2Classes.exe") & """")
+            Dim exited = program.WaitForExit(5000)
+            If Not exited Then program.Kill()
+            Assert.False(exited, "the program ended at once")
+        End Using
+    End Sub
+
+    <Theory>
+    <InlineData(UsingFunctions, "btnAddF")>
+    <InlineData(UsingAClassObject, "btnAdd")>
+    Public Sub AnEmptyBoxThrows(boxes As String, button As String)
+        Assert.Throws(Of InvalidCastException)(Function() Press(boxes, button, "", "10"))
+    End Sub
+
+    <Fact>
+    Public Sub FunctionsRoundHalvesToEven()
+        Assert.Equal("6", Press(UsingFunctions, "btnAddF", "2.5", "3.5"))
+    End Sub
+
+    <Theory>
+    <InlineData(UsingFunctions, "btnAddF", "30000", "20000")>
+    <InlineData(UsingAClassObject, "btnAdd", "40000", "1")>
+    Public Sub ValuesBeyondInt16Overflow(boxes As String, button As String, x As String, y As String)
+        Assert.Throws(Of OverflowException)(Function() Press(boxes, button, x, y))
+    End Sub
+End Class
