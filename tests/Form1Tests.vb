@@ -32,17 +32,12 @@ Public Class Form1Tests
     Private Const UsingAClassObject = "txtFirst,txtSecond,lblClassAnswer"
 
     <Theory>
-    <InlineData(UsingFunctions, "btnAddF")>
-    <InlineData(UsingAClassObject, "btnAdd")>
-    Public Sub AddShowsTheSum(boxes As String, button As String)
-        Assert.Equal("17", Press(boxes, button, "7", "10"))
-    End Sub
-
-    <Theory>
-    <InlineData(UsingFunctions, "btnSubtractF")>
-    <InlineData(UsingAClassObject, "btnSubtract")>
-    Public Sub SubtractShowsTheDifference(boxes As String, button As String)
-        Assert.Equal("-3", Press(boxes, button, "7", "10"))
+    <InlineData(UsingFunctions, "btnAddF", "17")>
+    <InlineData(UsingFunctions, "btnSubtractF", "-3")>
+    <InlineData(UsingAClassObject, "btnAdd", "17")>
+    <InlineData(UsingAClassObject, "btnSubtract", "-3")>
+    Public Sub AddAndSubtractShowTheAnswer(boxes As String, button As String, expected As String)
+        Assert.Equal(expected, Press(boxes, button, "7", "10"))
     End Sub
 
     <Theory>
