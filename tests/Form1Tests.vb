@@ -59,7 +59,7 @@ Public Class Form1Tests
 
     <Fact>
     Public Sub TheProgramStartsAndStaysOpen()
-        ' The built program as a user starts it, from the folder it was built into.
+        ' The built program, started with mono as a user starts it, from the copy the build puts beside the tests.
         Using program = Process.Start("mono", """" & IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Intro2Classes.exe") & """")
             Dim exited = program.WaitForExit(5000)
             If Not exited Then program.Kill()
