@@ -3,14 +3,14 @@
 ''' </summary>
 Public Class NumberMachine
 
-    Function DoAddition(ByVal x As Int16, ByVal y As Int16) As Int16
-        Dim myAnswer As Int16
-        myAnswer = x + y
+    Function DoAddition(ByVal x As Int16, ByVal y As Int16) As Integer
+        Dim myAnswer As Integer
+        myAnswer = CInt(x) + y
         Return myAnswer
     End Function
-    Function DoSubtraction(ByVal x As Int16, ByVal y As Int16) As Int16
-        Dim myAnswer As Int16
-        myAnswer = x - y
+    Function DoSubtraction(ByVal x As Int16, ByVal y As Int16) As Integer
+        Dim myAnswer As Integer
+        myAnswer = CInt(x) - y
         Return myAnswer
     End Function
 

@@ -1,6 +1,6 @@
 Public Class Form1
     '  Master Declarations
-    Dim firstNumber, secondNumber, myAnswer As Int16
+    Dim firstNumber, secondNumber As Int16, myAnswer As Integer
     Private Sub btnAddF_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAddF.Click
         ' CSng throws on empty or non-numeric text; the Single is then rounded into Int16, so 2.5
         ' becomes 2 and 3.5 becomes 4.
@@ -15,12 +15,12 @@ Public Class Form1
         secondNumber = CSng(txtFourth.Text)
         lblFunctionAnswer.Text = SubtractThem(firstNumber, secondNumber)
     End Sub
-    Private Function AddThem(ByVal x As Int16, ByVal y As Int16) As Int16
-        ' Int16 arithmetic, so 30000 + 20000 overflows instead of returning 50000.
-        Return x + y
+    Private Function AddThem(ByVal x As Int16, ByVal y As Int16) As Integer
+        ' Integer arithmetic, so 30000 + 20000 returns 50000.
+        Return CInt(x) + y
     End Function
-    Private Function SubtractThem(ByVal x As Int16, ByVal y As Int16) As Int16
-        Return x - y
+    Private Function SubtractThem(ByVal x As Int16, ByVal y As Int16) As Integer
+        Return CInt(x) - y
     End Function
 
     Private Sub btnClearF_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnClearF.Click

@@ -79,10 +79,17 @@ Public Class Form1Tests
         Assert.Equal("6", Press(UsingFunctions, "btnAddF", "2.5", "3.5"))
     End Sub
 
+    <Fact>
+    Public Sub ValuesBeyondInt16Overflow()
+        Assert.Throws(Of OverflowException)(Function() Press(UsingAClassObject, "btnAdd", "40000", "1"))
+    End Sub
+
     <Theory>
-    <InlineData(UsingFunctions, "btnAddF", "30000", "20000")>
-    <InlineData(UsingAClassObject, "btnAdd", "40000", "1")>
-    Public Sub ValuesBeyondInt16Overflow(boxes As String, button As String, x As String, y As String)
-        Assert.Throws(Of OverflowException)(Function() Press(boxes, button, x, y))
+    <InlineData(UsingFunctions, "btnAddF", "30000", "50000")>
+    <InlineData(UsingFunctions, "btnSubtractF", "-30000", "-50000")>
+    <InlineData(UsingAClassObject, "btnAdd", "30000", "50000")>
+    <InlineData(UsingAClassObject, "btnSubtract", "-30000", "-50000")>
+    Public Sub AnswersBeyondInt16AreShown(boxes As String, button As String, x As String, expected As String)
+        Assert.Equal(expected, Press(boxes, button, x, "20000"))
     End Sub
 End Class
