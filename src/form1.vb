@@ -4,16 +4,28 @@ Public Class Form1
     Private Sub btnAddF_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAddF.Click
         ' CSng throws on empty or non-numeric text; the Single is then rounded into Int16, so 2.5
         ' becomes 2 and 3.5 becomes 4.
-        firstNumber = CSng(txtThird.Text)
-        secondNumber = CSng(txtFourth.Text)
-        lblFunctionAnswer.Text = AddThem(firstNumber, secondNumber)
+        Try
+            firstNumber = CSng(txtThird.Text)
+            secondNumber = CSng(txtFourth.Text)
+            lblFunctionAnswer.Text = AddThem(firstNumber, secondNumber)
+        Catch ex As InvalidCastException
+            lblFunctionAnswer.Text = "Not a number"
+        Catch ex As OverflowException
+            lblFunctionAnswer.Text = "Out of range"
+        End Try
 
     End Sub
 
     Private Sub btnSubtractF_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSubtractF.Click
-        firstNumber = CSng(txtThird.Text)
-        secondNumber = CSng(txtFourth.Text)
-        lblFunctionAnswer.Text = SubtractThem(firstNumber, secondNumber)
+        Try
+            firstNumber = CSng(txtThird.Text)
+            secondNumber = CSng(txtFourth.Text)
+            lblFunctionAnswer.Text = SubtractThem(firstNumber, secondNumber)
+        Catch ex As InvalidCastException
+            lblFunctionAnswer.Text = "Not a number"
+        Catch ex As OverflowException
+            lblFunctionAnswer.Text = "Out of range"
+        End Try
     End Sub
     Private Function AddThem(ByVal x As Int16, ByVal y As Int16) As Integer
         ' Integer arithmetic, so 30000 + 20000 returns 50000.
@@ -34,18 +46,30 @@ Public Class Form1
         Dim newValues As New NumberMachine()
         ' CInt accepts values beyond Int16, but narrowing into firstNumber then throws for them,
         ' e.g. 40000.
-        firstNumber = CInt(txtFirst.Text)
-        secondNumber = CInt(txtSecond.Text)
-        myAnswer = newValues.DoAddition(firstNumber, secondNumber)
-        lblClassAnswer.Text = myAnswer
+        Try
+            firstNumber = CInt(txtFirst.Text)
+            secondNumber = CInt(txtSecond.Text)
+            myAnswer = newValues.DoAddition(firstNumber, secondNumber)
+            lblClassAnswer.Text = myAnswer
+        Catch ex As InvalidCastException
+            lblClassAnswer.Text = "Not a number"
+        Catch ex As OverflowException
+            lblClassAnswer.Text = "Out of range"
+        End Try
     End Sub
 
     Private Sub btnSubtract_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSubtract.Click
         Dim newValues As New NumberMachine()
-        firstNumber = CInt(txtFirst.Text)
-        secondNumber = CInt(txtSecond.Text)
-        myAnswer = newValues.DoSubtraction(firstNumber, secondNumber)
-        lblClassAnswer.Text = myAnswer
+        Try
+            firstNumber = CInt(txtFirst.Text)
+            secondNumber = CInt(txtSecond.Text)
+            myAnswer = newValues.DoSubtraction(firstNumber, secondNumber)
+            lblClassAnswer.Text = myAnswer
+        Catch ex As InvalidCastException
+            lblClassAnswer.Text = "Not a number"
+        Catch ex As OverflowException
+            lblClassAnswer.Text = "Out of range"
+        End Try
     End Sub
 
     Private Sub btnClear_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnClear.Click

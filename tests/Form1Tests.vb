@@ -67,29 +67,19 @@ Public Class Form1Tests
         End Using
     End Sub
 
+    ' Halves round to even in the functions group; answers beyond Int16 are shown; a box that can't be
+    ' read (the placeholder text it starts with, empty, or beyond Int16) is shown in place of the answer.
     <Theory>
-    <InlineData(UsingFunctions, "btnAddF")>
-    <InlineData(UsingAClassObject, "btnAdd")>
-    Public Sub AnEmptyBoxThrows(boxes As String, button As String)
-        Assert.Throws(Of InvalidCastException)(Function() Press(boxes, button, "", "10"))
-    End Sub
-
-    <Fact>
-    Public Sub FunctionsRoundHalvesToEven()
-        Assert.Equal("6", Press(UsingFunctions, "btnAddF", "2.5", "3.5"))
-    End Sub
-
-    <Fact>
-    Public Sub ValuesBeyondInt16Overflow()
-        Assert.Throws(Of OverflowException)(Function() Press(UsingAClassObject, "btnAdd", "40000", "1"))
-    End Sub
-
-    <Theory>
-    <InlineData(UsingFunctions, "btnAddF", "30000", "50000")>
-    <InlineData(UsingFunctions, "btnSubtractF", "-30000", "-50000")>
-    <InlineData(UsingAClassObject, "btnAdd", "30000", "50000")>
-    <InlineData(UsingAClassObject, "btnSubtract", "-30000", "-50000")>
-    Public Sub AnswersBeyondInt16AreShown(boxes As String, button As String, x As String, expected As String)
-        Assert.Equal(expected, Press(boxes, button, x, "20000"))
+    <InlineData(UsingFunctions, "btnAddF", "2.5", "3.5", "6")>
+    <InlineData(UsingFunctions, "btnAddF", "30000", "20000", "50000")>
+    <InlineData(UsingFunctions, "btnSubtractF", "-30000", "20000", "-50000")>
+    <InlineData(UsingAClassObject, "btnAdd", "30000", "20000", "50000")>
+    <InlineData(UsingAClassObject, "btnSubtract", "-30000", "20000", "-50000")>
+    <InlineData(UsingFunctions, "btnAddF", "txtThird", "10", "Not a number")>
+    <InlineData(UsingFunctions, "btnSubtractF", "40000", "10", "Out of range")>
+    <InlineData(UsingAClassObject, "btnAdd", "", "10", "Not a number")>
+    <InlineData(UsingAClassObject, "btnSubtract", "40000", "10", "Out of range")>
+    Public Sub ValuesAtTheEdgesShowTheAnswerOrWhyThereIsNone(boxes As String, button As String, x As String, y As String, expected As String)
+        Assert.Equal(expected, Press(boxes, button, x, y))
     End Sub
 End Class
