@@ -4,14 +4,10 @@
 Public Class NumberMachine
 
     Function DoAddition(ByVal x As Int16, ByVal y As Int16) As Integer
-        Dim myAnswer As Integer
-        myAnswer = CInt(x) + y
-        Return myAnswer
+        Return CInt(x) + y
     End Function
     Function DoSubtraction(ByVal x As Int16, ByVal y As Int16) As Integer
-        Dim myAnswer As Integer
-        myAnswer = CInt(x) - y
-        Return myAnswer
+        Return CInt(x) - y
     End Function
 
 End Class
