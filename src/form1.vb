@@ -43,13 +43,13 @@ Public Class Form1
     End Sub
 
     Private Sub btnAdd_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAdd.Click
-        Dim newValues As New NumberMachine()
+        Dim myMachine As New NumberMachine()
         ' CInt accepts values beyond Int16, but narrowing into firstNumber then throws for them,
         ' e.g. 40000.
         Try
             firstNumber = CInt(txtFirst.Text)
             secondNumber = CInt(txtSecond.Text)
-            myAnswer = newValues.DoAddition(firstNumber, secondNumber)
+            myAnswer = myMachine.DoAddition(firstNumber, secondNumber)
             lblClassAnswer.Text = myAnswer
         Catch ex As InvalidCastException
             lblClassAnswer.Text = "Not a number"
@@ -59,11 +59,11 @@ Public Class Form1
     End Sub
 
     Private Sub btnSubtract_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSubtract.Click
-        Dim newValues As New NumberMachine()
+        Dim myMachine As New NumberMachine()
         Try
             firstNumber = CInt(txtFirst.Text)
             secondNumber = CInt(txtSecond.Text)
-            myAnswer = newValues.DoSubtraction(firstNumber, secondNumber)
+            myAnswer = myMachine.DoSubtraction(firstNumber, secondNumber)
             lblClassAnswer.Text = myAnswer
         Catch ex As InvalidCastException
             lblClassAnswer.Text = "Not a number"
